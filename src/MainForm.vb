@@ -35,13 +35,13 @@ Partial Public Class MainForm
 	Sub MainFormLoad(ByVal sender As Object, ByVal e As EventArgs)
 		' Both layers start from simple.png under the startup folder. If that file is missing,
 		' Load throws while the form is loading.
-		picBGLayer.Load(Application.StartupPath & "\DeutschesLogoPackSource\simple.png")
-		picBGLayer.Tag = Application.StartupPath & "\DeutschesLogoPackSource\simple.png"
+		picBGLayer.Load(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "simple.png"))
+		picBGLayer.Tag = Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "simple.png")
 		picBGLayer.SizeMode = PictureBoxSizeMode.CenterImage
 		picBGLayer.SizeMode = PictureBoxSizeMode.Zoom
 		
-		picOverlayLayer.Load(Application.StartupPath & "\DeutschesLogoPackSource\simple.png")
-		picOverlayLayer.Tag = Application.StartupPath & "\DeutschesLogoPackSource\simple.png"
+		picOverlayLayer.Load(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "simple.png"))
+		picOverlayLayer.Tag = Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "simple.png")
 		picOverlayLayer.SizeMode = PictureBoxSizeMode.CenterImage
 		picOverlayLayer.SizeMode = PictureBoxSizeMode.Zoom
 				
@@ -87,7 +87,7 @@ Partial Public Class MainForm
 		        ModLogoGraphics.DrawImage(LogoOverlay, 0, 0, CInt(tbWidth.Text), CInt(tbHeight.Text))
 				' The output takes the source file's name, so sources with the same name as files
 				' in the save path take their place.
-				logo.Save(tbSavePath.Text & "\" & Path.GetFileName(myFileSource.FullName).ToString()) 
+				logo.Save(Path.Combine(tbSavePath.Text, Path.GetFileName(myFileSource.FullName).ToString())) 
 			Next myFileSource
 		Catch ex As Exception
 			' One failing file ends the batch. Logos saved before it stay on disk.
@@ -121,7 +121,7 @@ Partial Public Class MainForm
 			For Each myFileSource In myFileSources
 				' Each style goes through all source files before the next style starts, so every
 				' file is read three times.
-				Dim LogoBg As Image = Image.FromFile(Application.StartupPath & "\DeutschesLogoPackSource\simple.png")
+				Dim LogoBg As Image = Image.FromFile(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "simple.png"))
 				Dim LogoSrc As Image = Image.FromFile(myFileSource.FullName)
 				Dim logo As Bitmap = New Bitmap(CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 				Dim ModLogoGraphics As Graphics = Graphics.FromImage(logo) ' Create Graphics object for alteration.
@@ -130,22 +130,22 @@ Partial Public Class MainForm
 		        ModLogoGraphics.DrawImage(LogoSrc, CInt(tbDTOffset.Text), CInt(tbDTOffset.Text), CInt(tbDTWidth.Text) - 2 * CInt(tbDTOffset.Text), CInt(tbDTHeight.Text) - 2 * CInt(tbDTOffset.Text))
 				' CreateDirectory does nothing when the folder already exists, so calling it for
 				' each file is harmless.
-				Directory.CreateDirectory(tbDTOutput.Text & "\simple")
-				logo.Save(tbDTOutput.Text & "\simple\" & Path.GetFileName(myFileSource.FullName).ToString())
+				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "simple"))
+				logo.Save(Path.Combine(tbDTOutput.Text, "simple", Path.GetFileName(myFileSource.FullName).ToString()))
 			Next myFileSource
 			'=================================================================================================
 			' Deutsches Logo Pack - Klassisch
 			'=================================================================================================
 			For Each myFileSource In myFileSources
-				Dim LogoBg As Image = Image.FromFile(Application.StartupPath & "\DeutschesLogoPackSource\klassisch.png")
+				Dim LogoBg As Image = Image.FromFile(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "klassisch.png"))
 				Dim LogoSrc As Image = Image.FromFile(myFileSource.FullName)
 				Dim logo As Bitmap = New Bitmap(CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 				Dim ModLogoGraphics As Graphics = Graphics.FromImage(logo) ' Create Graphics object for alteration.
 		        'DrawImage(Image, x-coordinate, y-coordinate, Width, Height) 
 		        ModLogoGraphics.DrawImage(LogoBg, 0, 0, CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 		        ModLogoGraphics.DrawImage(LogoSrc, CInt(tbDTOffset.Text), CInt(tbDTOffset.Text), CInt(tbDTWidth.Text) - 2 * CInt(tbDTOffset.Text), CInt(tbDTHeight.Text) - 2 * CInt(tbDTOffset.Text))
-				Directory.CreateDirectory(tbDTOutput.Text & "\klassisch")
-				logo.Save(tbDTOutput.Text & "\klassisch\" & Path.GetFileName(myFileSource.FullName).ToString())
+				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "klassisch"))
+				logo.Save(Path.Combine(tbDTOutput.Text, "klassisch", Path.GetFileName(myFileSource.FullName).ToString()))
 			Next myFileSource
 			'=================================================================================================
 			' Deutsches Logo Pack - Modern
@@ -153,9 +153,9 @@ Partial Public Class MainForm
 			For Each myFileSource In myFileSources
 				' Only the modern style has an overlay layer. The simple and klassisch styles draw
 				' only the background and the source.
-				Dim LogoBg As Image = Image.FromFile(Application.StartupPath & "\DeutschesLogoPackSource\modernBGLayer.png")
+				Dim LogoBg As Image = Image.FromFile(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "modernBGLayer.png"))
 				Dim LogoSrc As Image = Image.FromFile(myFileSource.FullName)
-				Dim LogoOverlay As Image = Image.FromFile(Application.StartupPath & "\DeutschesLogoPackSource\modernOverlayLayer.png")
+				Dim LogoOverlay As Image = Image.FromFile(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "modernOverlayLayer.png"))
 				Dim logo As Bitmap = New Bitmap(CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 				Dim ModLogoGraphics As Graphics = Graphics.FromImage(logo) ' Create Graphics object for alteration.
 		        'DrawImage(Image, x-coordinate, y-coordinate, Width, Height) 
@@ -164,8 +164,8 @@ Partial Public Class MainForm
 		        ' The overlay is drawn last so it covers the source logo as well as the
 		        ' background.
 		        ModLogoGraphics.DrawImage(LogoOverlay, 0, 0, CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
-				Directory.CreateDirectory(tbDTOutput.Text & "\modern")
-				logo.Save(tbDTOutput.Text & "\modern\" & Path.GetFileName(myFileSource.FullName).ToString())
+				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "modern"))
+				logo.Save(Path.Combine(tbDTOutput.Text, "modern", Path.GetFileName(myFileSource.FullName).ToString()))
 			Next myFileSource
 		Catch ex As Exception
 			' A failure in any style stops the styles after it. Folders already written stay as
