@@ -161,10 +161,10 @@ Public Class MainFormTests
         Assert.Empty(Messages(Sub() Find(Of Button)("tbDTCreate").PerformClick()))
 
         Dim pixel = Function(file As String, x As Integer, y As Integer)
-                          Using picture As New Bitmap(file)
-                              Return picture.GetPixel(x, y)
-                          End Using
-                      End Function
+                        Using picture As New Bitmap(file)
+                            Return picture.GetPixel(x, y)
+                        End Using
+                    End Function
         Dim klassisch = pixel(Path.Combine(Application.StartupPath, "DeutschesLogoPackSource", "klassisch.png"), 0, 0)
         For Each style In {"simple", "klassisch", "modern"}
             Assert.Equal({"one.png", "two.png"}, Directory.GetFiles(Path.Combine(saved, style)).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
