@@ -85,9 +85,14 @@ Partial Public Class MainForm
 		        ' more leaves no room for it.
 		        ModLogoGraphics.DrawImage(LogoSrc, CInt(tbOffset.Text), CInt(tbOffset.Text), CInt(tbWidth.Text) - 2 * CInt(tbOffset.Text), CInt(tbHeight.Text) - 2 * CInt(tbOffset.Text))
 		        ModLogoGraphics.DrawImage(LogoOverlay, 0, 0, CInt(tbWidth.Text), CInt(tbHeight.Text))
+		        ModLogoGraphics.Dispose()
+		        LogoBg.Dispose()
+		        LogoSrc.Dispose()
+		        LogoOverlay.Dispose()
 				' The output takes the source file's name, so sources with the same name as files
 				' in the save path take their place.
 				logo.Save(Path.Combine(tbSavePath.Text, Path.GetFileName(myFileSource.FullName).ToString())) 
+				logo.Dispose()
 			Next myFileSource
 		Catch ex As Exception
 			' One failing file ends the batch. Logos saved before it stay on disk.
@@ -128,10 +133,14 @@ Partial Public Class MainForm
 		        'DrawImage(Image, x-coordinate, y-coordinate, Width, Height) 
 		        ModLogoGraphics.DrawImage(LogoBg, 0, 0, CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 		        ModLogoGraphics.DrawImage(LogoSrc, CInt(tbDTOffset.Text), CInt(tbDTOffset.Text), CInt(tbDTWidth.Text) - 2 * CInt(tbDTOffset.Text), CInt(tbDTHeight.Text) - 2 * CInt(tbDTOffset.Text))
+		        ModLogoGraphics.Dispose()
+		        LogoBg.Dispose()
+		        LogoSrc.Dispose()
 				' CreateDirectory does nothing when the folder already exists, so calling it for
 				' each file is harmless.
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "simple"))
 				logo.Save(Path.Combine(tbDTOutput.Text, "simple", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Dispose()
 			Next myFileSource
 			'=================================================================================================
 			' Deutsches Logo Pack - Klassisch
@@ -144,8 +153,12 @@ Partial Public Class MainForm
 		        'DrawImage(Image, x-coordinate, y-coordinate, Width, Height) 
 		        ModLogoGraphics.DrawImage(LogoBg, 0, 0, CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
 		        ModLogoGraphics.DrawImage(LogoSrc, CInt(tbDTOffset.Text), CInt(tbDTOffset.Text), CInt(tbDTWidth.Text) - 2 * CInt(tbDTOffset.Text), CInt(tbDTHeight.Text) - 2 * CInt(tbDTOffset.Text))
+		        ModLogoGraphics.Dispose()
+		        LogoBg.Dispose()
+		        LogoSrc.Dispose()
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "klassisch"))
 				logo.Save(Path.Combine(tbDTOutput.Text, "klassisch", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Dispose()
 			Next myFileSource
 			'=================================================================================================
 			' Deutsches Logo Pack - Modern
@@ -164,8 +177,13 @@ Partial Public Class MainForm
 		        ' The overlay is drawn last so it covers the source logo as well as the
 		        ' background.
 		        ModLogoGraphics.DrawImage(LogoOverlay, 0, 0, CInt(tbDTWidth.Text), CInt(tbDTHeight.Text))
+		        ModLogoGraphics.Dispose()
+		        LogoBg.Dispose()
+		        LogoSrc.Dispose()
+		        LogoOverlay.Dispose()
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "modern"))
 				logo.Save(Path.Combine(tbDTOutput.Text, "modern", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Dispose()
 			Next myFileSource
 		Catch ex As Exception
 			' A failure in any style stops the styles after it. Folders already written stay as
