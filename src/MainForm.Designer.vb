@@ -58,7 +58,7 @@ Partial Class MainForm
 		Me.groupBox5 = New System.Windows.Forms.GroupBox
 		Me.linkLabel1 = New System.Windows.Forms.LinkLabel
 		Me.label15 = New System.Windows.Forms.Label
-		Me.tbDTCreate = New System.Windows.Forms.Button
+		Me.btDTCreate = New System.Windows.Forms.Button
 		Me.label13 = New System.Windows.Forms.Label
 		Me.tbDTOutput = New System.Windows.Forms.TextBox
 		Me.label14 = New System.Windows.Forms.Label
@@ -346,7 +346,7 @@ Partial Class MainForm
 		Me.tabDtLogoPack.Controls.Add(Me.button4)
 		Me.tabDtLogoPack.Controls.Add(Me.button3)
 		Me.tabDtLogoPack.Controls.Add(Me.groupBox5)
-		Me.tabDtLogoPack.Controls.Add(Me.tbDTCreate)
+		Me.tabDtLogoPack.Controls.Add(Me.btDTCreate)
 		Me.tabDtLogoPack.Controls.Add(Me.label13)
 		Me.tabDtLogoPack.Controls.Add(Me.tbDTOutput)
 		Me.tabDtLogoPack.Controls.Add(Me.label14)
@@ -412,15 +412,15 @@ Partial Class MainForm
 		Me.label15.Text = "This function is especially for the ""Deutsches Logo Pack""." & vbCrLf & " It creates al"& _ 
 			"l different designs (simple, klassisch and modern)" & vbCrLf & " at once."
 		'
-		'tbDTCreate
+		'btDTCreate
 		'
-		Me.tbDTCreate.Location = New System.Drawing.Point(411, 250)
-		Me.tbDTCreate.Name = "tbDTCreate"
-		Me.tbDTCreate.Size = New System.Drawing.Size(112, 40)
-		Me.tbDTCreate.TabIndex = 9
-		Me.tbDTCreate.Text = "Create logos"
-		Me.tbDTCreate.UseVisualStyleBackColor = true
-		AddHandler Me.tbDTCreate.Click, AddressOf Me.TbDTCreateClick
+		Me.btDTCreate.Location = New System.Drawing.Point(411, 250)
+		Me.btDTCreate.Name = "btDTCreate"
+		Me.btDTCreate.Size = New System.Drawing.Size(112, 40)
+		Me.btDTCreate.TabIndex = 9
+		Me.btDTCreate.Text = "Create logos"
+		Me.btDTCreate.UseVisualStyleBackColor = true
+		AddHandler Me.btDTCreate.Click, AddressOf Me.BtDTCreateClick
 		'
 		'label13
 		'
@@ -640,7 +640,7 @@ Partial Class MainForm
 	Private label14 As System.Windows.Forms.Label
 	Private tbDTOutput As System.Windows.Forms.TextBox
 	Private label13 As System.Windows.Forms.Label
-	Private tbDTCreate As System.Windows.Forms.Button
+	Private btDTCreate As System.Windows.Forms.Button
 	Private btCreate As System.Windows.Forms.Button
 	Private btLoadOverlay As System.Windows.Forms.Button
 	Private picOverlayLayer As System.Windows.Forms.PictureBox

@@ -105,7 +105,7 @@ Partial Public Class MainForm
 		End If
 	End Sub
 	
-	Sub TbDTCreateClick(ByVal sender As Object, ByVal e As EventArgs)
+	Sub BtDTCreateClick(ByVal sender As Object, ByVal e As EventArgs)
 	' This pack ignores the layers chosen on the first tab. Its backgrounds come from fixed files
 	' under the startup folder.
 	If Directory.Exists(tbDTSourceLogos.Text) And Directory.Exists(tbDTOutput.Text) Then

@@ -158,7 +158,7 @@ Public Class MainFormTests
     Public Sub LogoPackWritesEveryStyle()
         Dim saved = Prepare("tbDTSourceLogos", "tbDTOutput")
 
-        Assert.Empty(Messages(Sub() Find(Of Button)("tbDTCreate").PerformClick()))
+        Assert.Empty(Messages(Sub() Find(Of Button)("btDTCreate").PerformClick()))
 
         Dim pixel = Function(file As String, x As Integer, y As Integer)
                         Using picture As New Bitmap(file)
@@ -183,7 +183,7 @@ Public Class MainFormTests
     <InlineData("btCreate", "tbSourceLogo", "tbSavePath", False, True)>
     <InlineData("btCreate", "tbSourceLogo", "tbSavePath", True, False)>
     <InlineData("btCreate", "tbSourceLogo", "tbSavePath", False, False)>
-    <InlineData("tbDTCreate", "tbDTSourceLogos", "tbDTOutput", False, False)>
+    <InlineData("btDTCreate", "tbDTSourceLogos", "tbDTOutput", False, False)>
     Public Sub MissingFolderIsReportedAndNothingWritten(button As String, sourceBox As String, saveBox As String, sourceExists As Boolean, saveExists As Boolean)
         Dim saved = Prepare(sourceBox, saveBox)
         If Not sourceExists Then Directory.Delete(Find(Of TextBox)(sourceBox).Text, True)
@@ -198,7 +198,7 @@ Public Class MainFormTests
 
     <Theory>
     <InlineData("btCreate", "tbSourceLogo", "tbSavePath", "tbWidth")>
-    <InlineData("tbDTCreate", "tbDTSourceLogos", "tbDTOutput", "tbDTOffset")>
+    <InlineData("btDTCreate", "tbDTSourceLogos", "tbDTOutput", "tbDTOffset")>
     Public Sub SizeThatIsNotANumberEndsTheRun(button As String, sourceBox As String, saveBox As String, sizeBox As String)
         Dim saved = Prepare(sourceBox, saveBox)
         Find(Of MaskedTextBox)(sizeBox).Text = "six"
