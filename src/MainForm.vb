@@ -91,7 +91,7 @@ Partial Public Class MainForm
 		        LogoOverlay.Dispose()
 				' The output takes the source file's name, so sources with the same name as files
 				' in the save path take their place.
-				logo.Save(Path.Combine(tbSavePath.Text, Path.GetFileName(myFileSource.FullName).ToString())) 
+				logo.Save(Path.Combine(tbSavePath.Text, Path.GetFileName(myFileSource.FullName))) 
 				logo.Dispose()
 			Next myFileSource
 		Catch ex As Exception
@@ -139,7 +139,7 @@ Partial Public Class MainForm
 				' CreateDirectory does nothing when the folder already exists, so calling it for
 				' each file is harmless.
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "simple"))
-				logo.Save(Path.Combine(tbDTOutput.Text, "simple", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Save(Path.Combine(tbDTOutput.Text, "simple", Path.GetFileName(myFileSource.FullName)))
 				logo.Dispose()
 			Next myFileSource
 			'=================================================================================================
@@ -157,7 +157,7 @@ Partial Public Class MainForm
 		        LogoBg.Dispose()
 		        LogoSrc.Dispose()
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "klassisch"))
-				logo.Save(Path.Combine(tbDTOutput.Text, "klassisch", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Save(Path.Combine(tbDTOutput.Text, "klassisch", Path.GetFileName(myFileSource.FullName)))
 				logo.Dispose()
 			Next myFileSource
 			'=================================================================================================
@@ -182,7 +182,7 @@ Partial Public Class MainForm
 		        LogoSrc.Dispose()
 		        LogoOverlay.Dispose()
 				Directory.CreateDirectory(Path.Combine(tbDTOutput.Text, "modern"))
-				logo.Save(Path.Combine(tbDTOutput.Text, "modern", Path.GetFileName(myFileSource.FullName).ToString()))
+				logo.Save(Path.Combine(tbDTOutput.Text, "modern", Path.GetFileName(myFileSource.FullName)))
 				logo.Dispose()
 			Next myFileSource
 		Catch ex As Exception
